@@ -34,17 +34,16 @@ Public Class interChat
         End If
     End Sub
     ''' <summary>
-    ''' Shared by all three connect buttons and read only when a timer ticks. If another connect is
-    ''' clicked before the tick, that later URL is the one loaded.
+    ''' One per tab: each connect button sets its own, read when that tab's timer ticks.
     ''' </summary>
-    Dim sturl As String
+    Dim sturl, sturl2, sturl3 As String
     Private Sub cmdfcbkconnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfcbkconnect.Click
         sturl = "http://www.facebook.com/presence/popout.php?lite=true"
         tmrbar.Enabled = True
     End Sub
 
     Private Sub cmdwindowslive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdwindowslive.Click
-        sturl = "https://mid.live.com/si/login.aspx?wa=wsignin1.0&rpsnv=11&ct=1274461357&rver=5.5.4177.0&wp=MBI_MOBILE&wreply=http%3a%2f%2fmpeople.live.com%3a80%2fprofile%2fdefault.aspx%3fmkt%3den-US%26PreviewScreenWidth%3d176&lc=1033&id=258895"
+        sturl2 = "https://mid.live.com/si/login.aspx?wa=wsignin1.0&rpsnv=11&ct=1274461357&rver=5.5.4177.0&wp=MBI_MOBILE&wreply=http%3a%2f%2fmpeople.live.com%3a80%2fprofile%2fdefault.aspx%3fmkt%3den-US%26PreviewScreenWidth%3d176&lc=1033&id=258895"
         tmrbar2.Enabled = True
     End Sub
 
@@ -55,9 +54,9 @@ Public Class interChat
     Private Sub tmrbar2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrbar2.Tick
         If ProgressBar1.Value = 0 Then
             ProgressBar1.Value = ProgressBar1.Value + 10
-            WebBrowser2.Navigate(sturl)
+            WebBrowser2.Navigate(sturl2)
             ProgressBar1.Value = ProgressBar1.Value + 10
-            WebBrowser2.Navigate(sturl)
+            WebBrowser2.Navigate(sturl2)
             ProgressBar1.Value = ProgressBar1.Value + 80
             tmrbar2.Enabled = False
             imgwllogo.Visible = False
@@ -72,7 +71,7 @@ Public Class interChat
     End Sub
 
     Private Sub cmdebuddy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdebuddy.Click
-        sturl = "http://orlando.ebuddy.com/multi/new/index.vm?network"
+        sturl3 = "http://orlando.ebuddy.com/multi/new/index.vm?network"
         tmrbar3.Enabled = True
 
     End Sub
@@ -83,9 +82,9 @@ Public Class interChat
     Private Sub tmrbar3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrbar3.Tick
         If ProgressBar1.Value = 0 Then
             ProgressBar1.Value = ProgressBar1.Value + 10
-            WebBrowser3.Navigate(sturl)
+            WebBrowser3.Navigate(sturl3)
             ProgressBar1.Value = ProgressBar1.Value + 10
-            WebBrowser3.Navigate(sturl)
+            WebBrowser3.Navigate(sturl3)
             ProgressBar1.Value = ProgressBar1.Value + 80
             tmrbar3.Enabled = False
             imgebuddylogo.Visible = False
