@@ -220,7 +220,7 @@ Partial Class interChat
         'ContextMenuStrip2
         '
         Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.DisconnectToolStripMenuItem1})
-        Me.ContextMenuStrip2.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip2.Name = "ContextMenuStrip2"
         Me.ContextMenuStrip2.Size = New System.Drawing.Size(134, 92)
         '
         'ToolStripMenuItem1
@@ -294,7 +294,7 @@ Partial Class interChat
         'ContextMenuStrip3
         '
         Me.ContextMenuStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.BackToolStripMenuItem1, Me.ForwardToolStripMenuItem1, Me.DisconnectToolStripMenuItem2})
-        Me.ContextMenuStrip3.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip3.Name = "ContextMenuStrip3"
         Me.ContextMenuStrip3.Size = New System.Drawing.Size(134, 92)
         '
         'ToolStripMenuItem2
@@ -324,7 +324,7 @@ Partial Class interChat
         'cmsinterchat
         '
         Me.cmsinterchat.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem6, Me.ToolStripMenuItem5, Me.ExitInterChatToolStripMenuItem})
-        Me.cmsinterchat.Name = "ContextMenuStrip1"
+        Me.cmsinterchat.Name = "cmsinterchat"
         Me.cmsinterchat.Size = New System.Drawing.Size(160, 114)
         '
         'ToolStripMenuItem3
